@@ -1,7 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-Imports Xunit
-
 Public Class ResourcesTests
     <Fact>
     Public Sub EveryImagePropertyLoadsItsBitmap()
